@@ -124,40 +124,35 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnFolder_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Apply.Click
-        ' read registry values here
         Dim views As String = (lstFolder_Views.SelectedItem)
 
-        Dim regKey As Microsoft.Win32.RegistryKey
-        regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Classes\CLSID\{87D62D94-71B3-4b9a-9489-5FE6850DC73E}\InProcServer32")
-
-        Dim line1, line2 As String
-        line1 = regKey.GetValue("")
-        line2 = regKey.GetValue("ThreadingModel")
-
-        txtVideoLine1.Text = line1
-        txtVideoLine2.Text = line2
-
-        If line1 = "" Then
-            txtVideoLine1.Text = "Blank value found. Probably already changed."
-        End If
-
-        If line2 = "" Then
-            txtVideoLine2.Text = "Blank value found. Probably already changed."
-        End If
+        OpenShellNoRoam().SetValue("BagMRU Size", CInt(views))
 
         txtFolder_Display.Text = (views & " Folder Views Applied (Custom).")
     End Sub
 
     Private Sub btnFolder_Increase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Increase.Click
+        OpenShellNoRoam().SetValue("BagMRU Size", 4000)
         txtFolder_Display.Text = ("Folder Views Applied.")
     End Sub
 
     Private Sub btnFolder_Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Default.Click
+        OpenShellNoRoam().SetValue("BagMRU Size", 400)
         txtFolder_Display.Text = ("Folder Views Applied.")
     End Sub
 
     Private Sub btnFolder_Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Reset.Click
+        ' Deleting the saved views; a subkey that is already gone is passed over.
+        Dim regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
+        regKey.DeleteSubKeyTree("BagMRU", False)
+        regKey.DeleteSubKeyTree("Bags", False)
         txtFolder_Display.Text = ("Folder Views Applied.")
     End Sub
+
+    ' The folder views are kept under ShellNoRoam. CreateSubKey opens it writable, creating it
+    ' where it does not exist yet.
+    Private Function OpenShellNoRoam() As Microsoft.Win32.RegistryKey
+        Return Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\ShellNoRoam")
+    End Function
 
 End Class

@@ -142,7 +142,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnFolder_Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Reset.Click
-        ' Deleting the saved views; a subkey that is already gone is passed over.
+        ' The saved views go with all they hold; a subkey that is already gone is passed over.
         Dim regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
         regKey.DeleteSubKeyTree("BagMRU", False)
         regKey.DeleteSubKeyTree("Bags", False)

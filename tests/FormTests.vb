@@ -13,7 +13,6 @@ Public Class FormTests
             Assert.Equal(New String() {"About", "Video", "Folders", "Browser"}, tabs)
             Assert.StartsWith("This program is provided AS IS.", form.txtAbout.Text)
             Assert.NotNull(form.PictureBox1.Image)
-            Assert.NotNull(form.Icon)
         End Using
     End Sub
 

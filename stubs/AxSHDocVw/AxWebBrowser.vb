@@ -15,10 +15,8 @@ Public Class AxWebBrowser
     End Sub
 
     Public Sub Navigate(ByVal URL As String)
-        If Text <> URL Then
-            Text = URL
-            Invalidate()
-        End If
+        Text = URL
+        Invalidate()
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)

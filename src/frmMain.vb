@@ -33,13 +33,15 @@ Partial Public Class frmMain
 
     Private Sub btnVideoRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVideoRead.Click
         Dim regKey As Microsoft.Win32.RegistryKey
-        regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Classes\CLSID\{87D62D94-71B3-4b9a-9489-5FE6850DC73E}\InProcServer32")
+        regKey = OpenVideoKey(False)
+        If regKey Is Nothing Then Exit Sub
 
         Dim line1, line2 As String
         ' An empty name reads the key's default value. A missing value gives Nothing, and VB's =
         ' treats Nothing as equal to "", so the blank message below covers both cases.
         line1 = regKey.GetValue("")
         line2 = regKey.GetValue("ThreadingModel")
+        regKey.Close()
 
         txtVideoLine1.Text = line1
         txtVideoLine2.Text = line2
@@ -56,14 +58,14 @@ Partial Public Class frmMain
 
     Private Sub btnVideoNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVideoNew.Click
         Dim regKey As Microsoft.Win32.RegistryKey
-        ' Passing True opens the key writable, which under LocalMachine needs administrator
-        ' rights. OpenSubKey returns Nothing when the key is absent.
-        regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Classes\CLSID\{87D62D94-71B3-4b9a-9489-5FE6850DC73E}\InProcServer32", True)
+        regKey = OpenVideoKey(True)
+        If regKey Is Nothing Then Exit Sub
 
         ' Both values are emptied, not deleted, so the key stays in place for Set Default to
         ' rewrite.
         regKey.SetValue("", "")
         regKey.SetValue("ThreadingModel", "")
+        regKey.Close()
 
         txtVideoLine1.Text = "Configuration Changed!"
         txtVideoLine2.Text = "Configuration Changed!"
@@ -77,7 +79,8 @@ Partial Public Class frmMain
         Dim environVar1 As String = Environment.ExpandEnvironmentVariables(line1)
 
         Dim regKey As Microsoft.Win32.RegistryKey
-        regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Classes\CLSID\{87D62D94-71B3-4b9a-9489-5FE6850DC73E}\InProcServer32", True)
+        regKey = OpenVideoKey(True)
+        If regKey Is Nothing Then Exit Sub
 
         regKey.SetValue("", environVar1)
         regKey.SetValue("ThreadingModel", "Both")
@@ -85,8 +88,25 @@ Partial Public Class frmMain
         ' Read back after writing so the boxes show what the key now holds.
         txtVideoLine1.Text = regKey.GetValue("")
         txtVideoLine2.Text = regKey.GetValue("ThreadingModel")
+        regKey.Close()
 
     End Sub
+
+    ' Opens the Video key, writable for Set New and Set Default, which under LocalMachine needs
+    ' administrator rights. Where the key is absent or that is refused, both boxes say so and
+    ' Nothing is returned.
+    Private Function OpenVideoKey(ByVal writable As Boolean) As Microsoft.Win32.RegistryKey
+        Dim reason As String = "Key not found."
+        Try
+            OpenVideoKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Classes\CLSID\{87D62D94-71B3-4b9a-9489-5FE6850DC73E}\InProcServer32", writable)
+            If OpenVideoKey IsNot Nothing Then Exit Function
+        Catch ex As System.Security.SecurityException
+            reason = ex.Message
+        End Try
+        txtVideoLine1.Text = reason
+        txtVideoLine2.Text = reason
+        Return Nothing
+    End Function
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Try
@@ -126,18 +146,24 @@ Partial Public Class frmMain
     Private Sub btnFolder_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Apply.Click
         Dim views As String = (lstFolder_Views.SelectedItem)
 
-        OpenShellNoRoam().SetValue("BagMRU Size", CInt(views))
+        Using regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
+            regKey.SetValue("BagMRU Size", CInt(views))
+        End Using
 
         txtFolder_Display.Text = (views & " Folder Views Applied (Custom).")
     End Sub
 
     Private Sub btnFolder_Increase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Increase.Click
-        OpenShellNoRoam().SetValue("BagMRU Size", 4000)
+        Using regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
+            regKey.SetValue("BagMRU Size", 4000)
+        End Using
         txtFolder_Display.Text = ("Folder Views Applied.")
     End Sub
 
     Private Sub btnFolder_Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Default.Click
-        OpenShellNoRoam().SetValue("BagMRU Size", 400)
+        Using regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
+            regKey.SetValue("BagMRU Size", 400)
+        End Using
         txtFolder_Display.Text = ("Folder Views Applied.")
     End Sub
 
@@ -146,6 +172,7 @@ Partial Public Class frmMain
         Dim regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
         regKey.DeleteSubKeyTree("BagMRU", False)
         regKey.DeleteSubKeyTree("Bags", False)
+        regKey.Close()
         txtFolder_Display.Text = ("Folder Views Applied.")
     End Sub
 

@@ -4,11 +4,17 @@ Public Class VideoTests
     Private Const ShMedia As String = "C:\Windows\System32\ShMedia.dll"
     Private Const Blank As String = "Blank value found. Probably already changed."
 
-    Private Shared Function SetKey(ByVal line1 As String, ByVal line2 As String) As RegistryKey
-        Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey(KeyPath, True)
-        key.SetValue("", line1)
-        key.SetValue("ThreadingModel", line2)
-        Return key
+    Private Shared Sub SetKey(ByVal line1 As String, ByVal line2 As String)
+        Using key As RegistryKey = Registry.LocalMachine.CreateSubKey(KeyPath)
+            key.SetValue("", line1)
+            key.SetValue("ThreadingModel", line2)
+        End Using
+    End Sub
+
+    Private Shared Function Value(ByVal name As String) As Object
+        Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(KeyPath)
+            Return key.GetValue(name)
+        End Using
     End Function
 
     <Fact>
@@ -23,11 +29,11 @@ Public Class VideoTests
 
     <Fact>
     Public Sub SetNewClearsBothValuesAndReadKeyThenFindsThemBlank()
-        Dim key As RegistryKey = SetKey(ShMedia, "Both")
+        SetKey(ShMedia, "Both")
         Using form As WelmeMex.frmMain = ShowOn("tabVideo")
             form.btnVideoNew.PerformClick()
-            Assert.Equal("", key.GetValue(""))
-            Assert.Equal("", key.GetValue("ThreadingModel"))
+            Assert.Equal("", Value(""))
+            Assert.Equal("", Value("ThreadingModel"))
             Assert.Equal("Configuration Changed!", form.txtVideoLine1.Text)
             Assert.Equal("Configuration Changed!", form.txtVideoLine2.Text)
 
@@ -38,12 +44,27 @@ Public Class VideoTests
     End Sub
 
     <Fact>
+    Public Sub EachButtonSaysKeyNotFoundWhereTheKeyIsMissing()
+        Registry.LocalMachine.DeleteSubKeyTree(KeyPath, False)
+        Using form As WelmeMex.frmMain = ShowOn("tabVideo")
+            For Each button As Button In {form.btnVideoRead, form.btnVideoNew, form.btnVideoDefault}
+                form.txtVideoLine1.Text = ""
+                form.txtVideoLine2.Text = ""
+                button.PerformClick()
+                Assert.Equal("Key not found.", form.txtVideoLine1.Text)
+                Assert.Equal("Key not found.", form.txtVideoLine2.Text)
+            Next
+        End Using
+        Assert.Null(Registry.LocalMachine.OpenSubKey(KeyPath))
+    End Sub
+
+    <Fact>
     Public Sub SetDefaultWritesTheExpandedPathAndBoth()
-        Dim key As RegistryKey = SetKey("", "")
+        SetKey("", "")
         Using form As WelmeMex.frmMain = ShowOn("tabVideo")
             form.btnVideoDefault.PerformClick()
-            Assert.Equal(ShMedia, key.GetValue(""))
-            Assert.Equal("Both", key.GetValue("ThreadingModel"))
+            Assert.Equal(ShMedia, Value(""))
+            Assert.Equal("Both", Value("ThreadingModel"))
             Assert.Equal(ShMedia, form.txtVideoLine1.Text)
             Assert.Equal("Both", form.txtVideoLine2.Text)
         End Using

@@ -17,12 +17,12 @@ Partial Public Class frmMain
         ' Any failure to start the browser is swallowed, so the click does nothing instead of
         ' raising an error.
         Try
-            VisitLink1()
+            VisitLinkLanreRio()
         Catch ex As Exception
         End Try
     End Sub
 
-    Public Sub VisitLink1()
+    Public Sub VisitLinkLanreRio()
         Process.Start("http://www.samplestudio.example/")
     End Sub
 
@@ -110,7 +110,7 @@ Partial Public Class frmMain
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Try
-            VisitLink1()
+            VisitLinkLanreRio()
         Catch ex As Exception
 
         End Try

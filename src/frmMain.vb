@@ -72,17 +72,15 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnVideoDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVideoDefault.Click
-        Dim line1 As String = ("%SystemRoot%\System32\ShMedia.dll")
-
         ' The expanded path is stored as a plain string, for example
         ' C:\Windows\System32\ShMedia.dll as in txtVideoDefault.
-        Dim environVar1 As String = Environment.ExpandEnvironmentVariables(line1)
+        Dim shMediaPath As String = Environment.ExpandEnvironmentVariables("%SystemRoot%\System32\ShMedia.dll")
 
         Dim regKey As Microsoft.Win32.RegistryKey
         regKey = OpenVideoKey(True)
         If regKey Is Nothing Then Exit Sub
 
-        regKey.SetValue("", environVar1)
+        regKey.SetValue("", shMediaPath)
         regKey.SetValue("ThreadingModel", "Both")
 
         ' Read back after writing so the boxes show what the key now holds.

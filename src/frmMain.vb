@@ -117,8 +117,8 @@ Partial Public Class frmMain
 
     Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         Dim siteName As String = "samplestudio.example"
-        Dim siteFolder As String = ("/programming/vb/welmemex.php?nomenu=1")
-        Dim site As String = ("http://" & siteName & "/" & siteFolder)
+        Dim siteFolder As String = "/programming/vb/welmemex.php?nomenu=1"
+        Dim site As String = "http://" & siteName & "/" & siteFolder
 
         ' Paint runs on every repaint of the panel, so the page is navigated again each time. Any
         ' error from Navigate or Focus is ignored.
@@ -142,27 +142,27 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnFolder_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Apply.Click
-        Dim views As String = (lstFolder_Views.SelectedItem)
+        Dim views As String = lstFolder_Views.SelectedItem
 
         Using regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
             regKey.SetValue("BagMRU Size", CInt(views))
         End Using
 
-        txtFolder_Display.Text = (views & " Folder Views Applied (Custom).")
+        txtFolder_Display.Text = views & " Folder Views Applied (Custom)."
     End Sub
 
     Private Sub btnFolder_Increase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Increase.Click
         Using regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
             regKey.SetValue("BagMRU Size", 4000)
         End Using
-        txtFolder_Display.Text = ("Folder Views Applied.")
+        txtFolder_Display.Text = "Folder Views Applied."
     End Sub
 
     Private Sub btnFolder_Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Default.Click
         Using regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
             regKey.SetValue("BagMRU Size", 400)
         End Using
-        txtFolder_Display.Text = ("Folder Views Applied.")
+        txtFolder_Display.Text = "Folder Views Applied."
     End Sub
 
     Private Sub btnFolder_Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Reset.Click
@@ -171,7 +171,7 @@ Partial Public Class frmMain
         regKey.DeleteSubKeyTree("BagMRU", False)
         regKey.DeleteSubKeyTree("Bags", False)
         regKey.Close()
-        txtFolder_Display.Text = ("Folder Views Applied.")
+        txtFolder_Display.Text = "Folder Views Applied."
     End Sub
 
     ' The folder views are kept under ShellNoRoam. CreateSubKey opens it writable, creating it

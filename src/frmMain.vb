@@ -96,8 +96,8 @@ Partial Public Class frmMain
     Private Function OpenVideoKey(ByVal writable As Boolean) As Microsoft.Win32.RegistryKey
         Dim reason As String = "Key not found."
         Try
-            OpenVideoKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Classes\CLSID\{87D62D94-71B3-4b9a-9489-5FE6850DC73E}\InProcServer32", writable)
-            If OpenVideoKey IsNot Nothing Then Exit Function
+            Dim regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Classes\CLSID\{87D62D94-71B3-4b9a-9489-5FE6850DC73E}\InProcServer32", writable)
+            If regKey IsNot Nothing Then Return regKey
         Catch ex As System.Security.SecurityException
             reason = ex.Message
         End Try

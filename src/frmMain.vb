@@ -167,10 +167,10 @@ Partial Public Class frmMain
 
     Private Sub btnFolder_Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder_Reset.Click
         ' The saved views go with all they hold; a subkey that is already gone is passed over.
-        Dim regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
-        regKey.DeleteSubKeyTree("BagMRU", False)
-        regKey.DeleteSubKeyTree("Bags", False)
-        regKey.Close()
+        Using regKey As Microsoft.Win32.RegistryKey = OpenShellNoRoam()
+            regKey.DeleteSubKeyTree("BagMRU", False)
+            regKey.DeleteSubKeyTree("Bags", False)
+        End Using
         txtFolder_Display.Text = "Folder Views Applied."
     End Sub
 
